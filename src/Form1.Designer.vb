@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As Label
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents ComboBox4 As ComboBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents ComboBox3 As ComboBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents ComboBox8 As ComboBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents ComboBox7 As ComboBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents CheckBox7 As CheckBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents CheckBox6 As CheckBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents CheckBox5 As CheckBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents CheckBox3 As CheckBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents ComboBox6 As ComboBox
+    Friend WithEvents CheckBox2 As CheckBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents ST As PictureBox
+    Friend WithEvents Button1 As Button
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents PictureBox3 As PictureBox
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents Button2 As Button
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents Label21 As Label
+    Friend WithEvents ComboBox13 As ComboBox
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents ComboBox11 As ComboBox
+    Friend WithEvents Button8 As Button
+    Friend WithEvents TextBox4 As TextBox
+    Friend WithEvents Button6 As Button
+    Friend WithEvents TextBox3 As TextBox
+    Friend WithEvents Button3 As Button
+    Friend WithEvents TextBox2 As TextBox
+    Friend WithEvents Label20 As Label
+    Friend WithEvents PictureBox5 As PictureBox
+    Friend WithEvents Label7 As Label
+End Class

@@ -1,0 +1,260 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Holds the selected type text while the type handler runs and is set from ComboBox7 on every
+    ''' type change.
+    ''' </summary>
+    Dim a As String
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
+
+    End Sub
+
+    ''' <summary>
+    ''' Reacts to a change of enclosure type, the first choice in the chain.
+    ''' </summary>
+    Private Sub ComboBox7_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox7.SelectedIndexChanged
+        ' All branches compare against exact catalogue strings, so renaming an item in the type
+        ' list silently stops its branch from running.
+        a = ComboBox7.Text
+        ' Empties the depth list before any branch, so a type change, including the two steel
+        ' entries, leaves no stale depths.
+        ComboBox4.Items.Clear()
+        ' The rotating-frame type counts in units; the other three counted types count in modules.
+        ' The steel entries leave the label unchanged.
+        If a = "С поворотной рамой для 19'' оборудования" Then Label3.Text = "Юнитов"
+        If a = "Стандартный" Or a = "С панелью для модульного оборудования" Or a = "С внутренней дверью" Then Label3.Text = "Модулей, шт"
+        ' Each type branch shows exactly one of the four pictures, clears the later choices and
+        ' re-enables the size lists. The branches differ only in which picture is shown and which
+        ' routine is called at the end.
+        If a = "Стандартный" Then
+            ST.Visible = True
+            PictureBox1.Visible = False
+            PictureBox2.Visible = False
+            PictureBox3.Visible = False
+            ComboBox3.Items.Clear()
+            ' Clears the door, depth, height and width text so that no earlier choice stays shown
+            ' beside the new type. The width list itself is only rebuilt in the height handler.
+            ComboBox8.Text = ""
+            ComboBox3.Text = ""
+            ComboBox4.Text = ""
+            ComboBox1.Text = ""
+            ComboBox2.Text = ""
+            ComboBox1.Enabled = True
+            ComboBox2.Enabled = True
+            ComboBox4.Enabled = True
+            MOE10()
+        End If
+        If a = "С панелью для модульного оборудования" Then
+            ST.Visible = False
+            PictureBox1.Visible = True
+            PictureBox2.Visible = False
+            PictureBox3.Visible = False
+            ComboBox3.Items.Clear()
+            ComboBox8.Text = ""
+            ComboBox3.Text = ""
+            ComboBox4.Text = ""
+            ComboBox1.Text = ""
+            ComboBox2.Text = ""
+            ComboBox1.Enabled = True
+            ComboBox2.Enabled = True
+            ComboBox4.Enabled = True
+            MOE10()
+        End If
+        If a = "С внутренней дверью" Then
+            ST.Visible = False
+            PictureBox1.Visible = False
+            PictureBox2.Visible = True
+            PictureBox3.Visible = False
+            ComboBox3.Items.Clear()
+            ComboBox8.Text = ""
+            ComboBox3.Text = ""
+            ComboBox4.Text = ""
+            ComboBox1.Text = ""
+            ComboBox2.Text = ""
+            ComboBox1.Enabled = True
+            ComboBox2.Enabled = True
+            ComboBox4.Enabled = True
+            MOE10()
+        End If
+        If a = "С поворотной рамой для 19'' оборудования" Then
+            ST.Visible = False
+            PictureBox1.Visible = False
+            PictureBox2.Visible = False
+            PictureBox3.Visible = True
+            ComboBox3.Items.Clear()
+            ComboBox8.Text = ""
+            ComboBox3.Text = ""
+            ComboBox4.Text = ""
+            ComboBox1.Text = ""
+            ComboBox2.Text = ""
+            ComboBox1.Enabled = True
+            ComboBox2.Enabled = True
+            ComboBox4.Enabled = True
+            ' The rotating-frame type calls MOE11 while the other three types call MOE10.
+            MOE11()
+        End If
+
+        ' Both steel entries hide every picture. They do not clear the other choices, re-enable
+        ' the lists or call MOE10 or MOE11.
+        If a = "Нержавеющая сталь AISI 304" Then
+            ST.Visible = False
+            PictureBox1.Visible = False
+            PictureBox2.Visible = False
+            PictureBox3.Visible = False
+        End If
+        If a = "Нержавеющая сталь AISI 316" Then
+            ST.Visible = False
+            PictureBox1.Visible = False
+            PictureBox2.Visible = False
+            PictureBox3.Visible = False
+        End If
+    End Sub
+
+    Private Sub TableLayoutPanel1_Paint(sender As Object, e As PaintEventArgs)
+
+    End Sub
+
+    ''' <summary>
+    ''' Builds the width list from all four earlier choices: type, door, depth and height. For
+    ''' example, standard, single-leaf, depth 200 and height 500 gives widths 300, 400, 500 and 600,
+    ''' while the inner-door type with the same sizes gives 300, 400 and 500.
+    ''' </summary>
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+
+        ' Clears the widths first because each matching block below only adds. Without this,
+        ' widths from the previous height would pile up.
+        ComboBox2.Items.Clear()
+        ComboBox2.Text = ""
+        ' At most one block matches any combination, so no width is added twice. A combination
+        ' with no block leaves the width list empty, which is always the case for the panel and
+        ' rotating-frame types here.
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "150" And ComboBox1.Text = "200" Then ComboBox2.Items.Add("300")
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "150" And ComboBox1.Text = "300" Then
+            ComboBox2.Items.Add("250")
+            ComboBox2.Items.Add("300")
+            ComboBox2.Items.Add("400")
+        End If
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "150" And ComboBox1.Text = "400" Then ComboBox2.Items.Add("300")
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "150" And ComboBox1.Text = "500" Then ComboBox2.Items.Add("300")
+
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "200" And ComboBox1.Text = "300" Then ComboBox2.Items.Add("400")
+        ' VB gives And higher precedence than Or, so this reads as (standard type and its sizes)
+        ' Or (inner-door type and the same sizes). Neither operator short-circuits, so every
+        ' comparison runs.
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "200" And ComboBox1.Text = "400" Or ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "200" And ComboBox1.Text = "400" Then
+            ComboBox2.Items.Add("300")
+            ComboBox2.Items.Add("400")
+            ComboBox2.Items.Add("600")
+        End If
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "200" And ComboBox1.Text = "500" Then
+            ComboBox2.Items.Add("300")
+            ComboBox2.Items.Add("400")
+            ComboBox2.Items.Add("500")
+            ComboBox2.Items.Add("600")
+        End If
+        If ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "200" And ComboBox1.Text = "500" Then
+            ComboBox2.Items.Add("300")
+            ComboBox2.Items.Add("400")
+            ComboBox2.Items.Add("500")
+        End If
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "200" And ComboBox1.Text = "600" Then
+            ComboBox2.Items.Add("400")
+            ComboBox2.Items.Add("500")
+        End If
+        If ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "200" And ComboBox1.Text = "600" Then ComboBox2.Items.Add("400")
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "200" And ComboBox1.Text = "700" Or ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "200" And ComboBox1.Text = "700" Then ComboBox2.Items.Add("500")
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "200" And ComboBox1.Text = "800" Then
+            ComboBox2.Items.Add("600")
+            ComboBox2.Items.Add("800")
+        End If
+        If ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "200" And ComboBox1.Text = "800" Then ComboBox2.Items.Add("600")
+
+
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "250" And ComboBox1.Text = "500" Or ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "250" And ComboBox1.Text = "500" Then ComboBox2.Items.Add("400")
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "250" And ComboBox1.Text = "600" Or ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "250" And ComboBox1.Text = "600" Then
+            ComboBox2.Items.Add("400")
+            ComboBox2.Items.Add("600")
+        End If
+
+
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "250" And ComboBox1.Text = "700" Or ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "250" And ComboBox1.Text = "700" Then ComboBox2.Items.Add("500")
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "250" And ComboBox1.Text = "800" Or ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "250" And ComboBox1.Text = "800" Then ComboBox2.Items.Add("600")
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "250" And ComboBox1.Text = "1000" Or ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "250" And ComboBox1.Text = "1000" Then ComboBox2.Items.Add("600")
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "300" And ComboBox1.Text = "500" Then
+            ComboBox2.Items.Add("500")
+            ComboBox2.Items.Add("600")
+        End If
+        If ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "300" And ComboBox1.Text = "500" Then ComboBox2.Items.Add("500")
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "300" And ComboBox1.Text = "800" Then
+            ComboBox2.Items.Add("600")
+            ComboBox2.Items.Add("800")
+        End If
+        If ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "300" And ComboBox1.Text = "800" Then ComboBox2.Items.Add("600")
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "300" And ComboBox1.Text = "1000" Or ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "300" And ComboBox1.Text = "1000" Then
+            ComboBox2.Items.Add("600")
+            ComboBox2.Items.Add("800")
+        End If
+
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "300" And ComboBox1.Text = "1200" Or ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "300" And ComboBox1.Text = "1200" Then
+            ComboBox2.Items.Add("600")
+            ComboBox2.Items.Add("800")
+        End If
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "300" And ComboBox1.Text = "1400" Then
+            ComboBox2.Items.Add("600")
+            ComboBox2.Items.Add("800")
+        End If
+
+
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "400" And ComboBox1.Text = "600" Or ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "400" And ComboBox1.Text = "600" Then
+            ComboBox2.Items.Add("400")
+            ComboBox2.Items.Add("600")
+        End If
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "400" And ComboBox1.Text = "800" Then
+            ComboBox2.Items.Add("600")
+            ComboBox2.Items.Add("800")
+        End If
+        If ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "400" And ComboBox1.Text = "800" Then ComboBox2.Items.Add("600")
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "400" And ComboBox1.Text = "1000" Or ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "400" And ComboBox1.Text = "1000" Then
+            ComboBox2.Items.Add("600")
+            ComboBox2.Items.Add("800")
+        End If
+
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "400" And ComboBox1.Text = "1200" Or ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" And ComboBox4.Text = "400" And ComboBox1.Text = "1200" Then
+            ComboBox2.Items.Add("600")
+            ComboBox2.Items.Add("800")
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Fills the depth list only for a single-leaf door with the standard or inner-door type. Any
+    ''' other pair adds nothing.
+    ''' </summary>
+    Private Sub ComboBox8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox8.SelectedIndexChanged
+
+        ' This handler adds to the depth list without emptying it. The list is emptied when the
+        ' type changes, so choosing a door again for the same type adds the depths again.
+        If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" Then
+            ComboBox4.Items.Add("150")
+            ComboBox4.Items.Add("200")
+            ComboBox4.Items.Add("250")
+            ComboBox4.Items.Add("300")
+            ComboBox4.Items.Add("400")
+        End If
+        If ComboBox7.Text = "С внутренней дверью" And ComboBox8.Text = "Одностворчатая" Then
+            ComboBox4.Items.Add("200")
+            ComboBox4.Items.Add("250")
+            ComboBox4.Items.Add("300")
+            ComboBox4.Items.Add("400")
+        End If
+
+    End Sub
+
+
+End Class
