@@ -87,6 +87,7 @@ Partial Public Class Form1
         ' TextBox1 is rewritten from i on every click, so anything typed into it directly is
         ' replaced.
         TextBox1.Text = i
+        ComboBox13.SelectedIndex = -1
         ComboBox13.Text = ""
         TextBox2.Text = ""
     End Sub
@@ -116,6 +117,7 @@ Partial Public Class Form1
         MOE5()
         i = i + vbCrLf + q
         TextBox1.Text = i
+        ComboBox11.SelectedIndex = -1
         ComboBox11.Text = ""
         TextBox3.Text = ""
     End Sub
@@ -159,6 +161,7 @@ Partial Public Class Form1
         MOE6()
         i = i + vbCrLf + l
         TextBox1.Text = i
+        ComboBox6.SelectedIndex = -1
         ComboBox6.Text = ""
         TextBox4.Text = ""
     End Sub

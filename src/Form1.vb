@@ -39,11 +39,15 @@ Partial Public Class Form1
             PictureBox3.Visible = False
             ComboBox3.Items.Clear()
             ' Clears the door, depth, height and width text so that no earlier choice stays shown
-            ' beside the new type. The width list itself is only rebuilt in the height handler.
+            ' beside the new type, and unselects the door, height and width so that the same item
+            ' can be picked again. The width list itself is only rebuilt in the height handler.
+            ComboBox8.SelectedIndex = -1
             ComboBox8.Text = ""
             ComboBox3.Text = ""
             ComboBox4.Text = ""
+            ComboBox1.SelectedIndex = -1
             ComboBox1.Text = ""
+            ComboBox2.SelectedIndex = -1
             ComboBox2.Text = ""
             ComboBox1.Enabled = True
             ComboBox2.Enabled = True
@@ -56,10 +60,13 @@ Partial Public Class Form1
             PictureBox2.Visible = False
             PictureBox3.Visible = False
             ComboBox3.Items.Clear()
+            ComboBox8.SelectedIndex = -1
             ComboBox8.Text = ""
             ComboBox3.Text = ""
             ComboBox4.Text = ""
+            ComboBox1.SelectedIndex = -1
             ComboBox1.Text = ""
+            ComboBox2.SelectedIndex = -1
             ComboBox2.Text = ""
             ComboBox1.Enabled = True
             ComboBox2.Enabled = True
@@ -72,10 +79,13 @@ Partial Public Class Form1
             PictureBox2.Visible = True
             PictureBox3.Visible = False
             ComboBox3.Items.Clear()
+            ComboBox8.SelectedIndex = -1
             ComboBox8.Text = ""
             ComboBox3.Text = ""
             ComboBox4.Text = ""
+            ComboBox1.SelectedIndex = -1
             ComboBox1.Text = ""
+            ComboBox2.SelectedIndex = -1
             ComboBox2.Text = ""
             ComboBox1.Enabled = True
             ComboBox2.Enabled = True
@@ -88,10 +98,13 @@ Partial Public Class Form1
             PictureBox2.Visible = False
             PictureBox3.Visible = True
             ComboBox3.Items.Clear()
+            ComboBox8.SelectedIndex = -1
             ComboBox8.Text = ""
             ComboBox3.Text = ""
             ComboBox4.Text = ""
+            ComboBox1.SelectedIndex = -1
             ComboBox1.Text = ""
+            ComboBox2.SelectedIndex = -1
             ComboBox2.Text = ""
             ComboBox1.Enabled = True
             ComboBox2.Enabled = True
