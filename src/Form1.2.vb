@@ -110,16 +110,15 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ComboBox5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox5.SelectedIndexChanged
+    Private Sub ComboBox5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox5.SelectedIndexChanged, ComboBox2.SelectedIndexChanged
         ' Clearing first means a mounting choice that matches no rule yields nothing, instead of
         ' keeping the article from the previous choice.
         d = ""
 
         If ComboBox5.Text = "настенные, до 60 кг" Then d = "R5A50"
         If ComboBox5.Text = "настенные, до 100 кг" Then d = "R5A55"
-        ' Post mounting depends on the width, read from ComboBox2 at the moment the mounting
-        ' selection changes. Changing the width afterwards does not recompute d. Widths not listed
-        ' below leave d empty.
+        ' Post mounting depends on the width in ComboBox2, so a change of the width recomputes d
+        ' as well. Widths not listed below leave d empty.
         If ComboBox5.Text = "к столбам" And ComboBox2.Text = "300" Then d = "R5FB300"
         If ComboBox5.Text = "к столбам" And ComboBox2.Text = "400" Then d = "R5FB400"
         If ComboBox5.Text = "к столбам" And ComboBox2.Text = "500" Then d = "R5FB500"

@@ -136,9 +136,10 @@ Partial Public Class Form1
     ''' <summary>
     ''' Builds the width list from all four earlier choices: type, door, depth and height. For
     ''' example, standard, single-leaf, depth 200 and height 500 gives widths 300, 400, 500 and 600,
-    ''' while the inner-door type with the same sizes gives 300, 400 and 500.
+    ''' while the inner-door type with the same sizes gives 300, 400 and 500. It runs when the height
+    ''' or the depth changes, so the widths always belong to the depth shown.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged, ComboBox4.SelectedIndexChanged
 
         ' Clears the widths first because each matching block below only adds. Without this,
         ' widths from the previous height would pile up.
@@ -269,5 +270,43 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' A module or unit count sets the depth, height and width of the smallest enclosure that takes
+    ''' it and locks the three lists; "другое" unlocks them for a free choice.
+    ''' </summary>
+    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
+        If ComboBox3.Text = "другое" Then
+            ComboBox4.Enabled = True
+            ComboBox1.Enabled = True
+            ComboBox2.Enabled = True
+        End If
+        If ComboBox3.Text = "20 (2x10)" Then SetSizes("150", "400", "300")
+        If ComboBox3.Text = "32 (2x16)" Then SetSizes("200", "400", "400")
+        If ComboBox3.Text = "30 (3x10)" Then SetSizes("150", "500", "300")
+        If ComboBox3.Text = "48 (3x16)" Then SetSizes("200", "500", "400")
+        If ComboBox3.Text = "63 (3x21)" Then SetSizes("200", "500", "500")
+        If ComboBox3.Text = "64 (4x16)" Then SetSizes("200", "600", "400")
+        If ComboBox3.Text = "84 (4x21)" Then SetSizes("200", "700", "500")
+        If ComboBox3.Text = "78 (3x26)" Then SetSizes("250", "600", "600")
+        If ComboBox3.Text = "104 (4x26)" Then SetSizes("200", "800", "600")
+        If ComboBox3.Text = "130 (5x26)" Then SetSizes("250", "1000", "600")
+        If ComboBox3.Text = "156 (6x26)" Then SetSizes("200", "1200", "600")
+        If ComboBox3.Text = "3U" Then SetSizes("200", "400", "600")
+        If ComboBox3.Text = "6U" Then SetSizes("200", "400", "600")
+        If ComboBox3.Text = "9U" Then SetSizes("250", "600", "600")
+        If ComboBox3.Text = "12U" Then SetSizes("200", "800", "600")
+        If ComboBox3.Text = "15U" Then SetSizes("200", "800", "600")
+    End Sub
+
+    Private Sub SetSizes(depth As String, height As String, width As String)
+        ' Depth, then height, then width: setting a list's text can fire the handlers that clear
+        ' the lists after it.
+        ComboBox4.Text = depth
+        ComboBox1.Text = height
+        ComboBox2.Text = width
+        ComboBox4.Enabled = False
+        ComboBox1.Enabled = False
+        ComboBox2.Enabled = False
+    End Sub
 
 End Class

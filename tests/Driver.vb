@@ -14,6 +14,33 @@ Module Driver
         box.SelectedIndex = box.Items.IndexOf(text)
     End Sub
 
+    ''' <summary>
+    ''' Picks a type, the single-leaf door and the three sizes, in the order of the form.
+    ''' </summary>
+    Sub Cabinet(form As Form1, type As String, depth As String, height As String, width As String)
+        Pick(form.ComboBox7, type)
+        Pick(form.ComboBox8, "Одностворчатая")
+        Pick(form.ComboBox4, depth)
+        Pick(form.ComboBox1, height)
+        Pick(form.ComboBox2, width)
+    End Sub
+
+    ''' <summary>
+    ''' Runs act and closes each message box that it shows, as a user would; returns their number.
+    ''' </summary>
+    Function Boxes(act As Action) As Integer
+        Dim count = 0
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) open.Modal)
+                                   If box IsNot Nothing Then box.Close() : count += 1
+                               End Sub
+        timer.Start()
+        act()
+        timer.Dispose()
+        Return count
+    End Function
+
     Function Items(box As ComboBox) As String()
         Return box.Items.Cast(Of String)().ToArray()
     End Function
