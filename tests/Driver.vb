@@ -1,11 +1,23 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: CollectionBehavior(DisableTestParallelization:=True, MaxParallelThreads:=1)>
 
 ''' <summary>
 ''' Drives a shown Form1 as a user does, so that the form's own handlers run.
 ''' </summary>
 Module Driver
+    Private shown As Integer
+
+    ''' <summary>
+    ''' Shows a new Form1 and closes each message box that it shows, as a user would, counting them.
+    ''' </summary>
     Function Opened() As Form1
         Dim form As New Form1()
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) open.Modal)
+                                    If box IsNot Nothing Then box.Close() : shown += 1
+                                End Sub
+        AddHandler form.Disposed, Sub() closer.Dispose()
+        closer.Start()
         form.Show()
         Return form
     End Function
@@ -26,19 +38,12 @@ Module Driver
     End Sub
 
     ''' <summary>
-    ''' Runs act and closes each message box that it shows, as a user would; returns their number.
+    ''' Runs act and returns the number of message boxes that it showed.
     ''' </summary>
     Function Boxes(act As Action) As Integer
-        Dim count = 0
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) open.Modal)
-                                   If box IsNot Nothing Then box.Close() : count += 1
-                               End Sub
-        timer.Start()
+        Dim before = shown
         act()
-        timer.Dispose()
-        Return count
+        Return shown - before
     End Function
 
     Function Items(box As ComboBox) As String()

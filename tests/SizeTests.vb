@@ -1,9 +1,31 @@
 Public Class SizeTests
     <Fact>
+    Sub DoorOffersDepthsOfType()
+        Using f = Opened()
+            Pick(f.ComboBox7, "Стандартный")
+            Pick(f.ComboBox8, "Одностворчатая")
+            Assert.Equal({"150", "200", "250", "300", "400"}, Items(f.ComboBox4))
+            Pick(f.ComboBox7, "С внутренней дверью")
+            Assert.Empty(Items(f.ComboBox4))
+            Pick(f.ComboBox8, "Одностворчатая")
+            Assert.Equal({"200", "250", "300", "400"}, Items(f.ComboBox4))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub HeightOffersWidthsOfTypeAndDepth()
+        Using f = Opened()
+            Cabinet(f, "С внутренней дверью", "200", "500", "400")
+            Assert.Equal({"300", "400", "500"}, Items(f.ComboBox2))
+            Cabinet(f, "Стандартный", "200", "500", "400")
+            Assert.Equal({"300", "400", "500", "600"}, Items(f.ComboBox2))
+        End Using
+    End Sub
+
+    <Fact>
     Sub DepthChangeRebuildsWidths()
         Using f = Opened()
             Cabinet(f, "Стандартный", "200", "500", "400")
-            Assert.Equal({"300", "400", "500", "600"}, Items(f.ComboBox2))
             Pick(f.ComboBox4, "150")
             Assert.Equal({"300"}, Items(f.ComboBox2))
             Assert.Equal("", f.ComboBox2.Text)

@@ -18,4 +18,23 @@ Public Class StartTests
             Assert.Equal({"3U", "6U", "9U", "12U", "15U"}, Items(f.ComboBox3))
         End Using
     End Sub
+
+    <Fact>
+    Sub HoverShowsHelpPictureAndHighlight()
+        Using f = Opened()
+            For Each control As Control In {f.Label9, f.CheckBox3}
+                Assert.Equal(Color.White, f.Label9.BackColor)
+                Hover(control, "OnMouseEnter")
+                Assert.True(f.PictureBox10.Visible)
+                Assert.Equal({Color.LightBlue, Color.LightBlue}, {f.Label9.BackColor, f.CheckBox3.BackColor})
+                Hover(control, "OnMouseLeave")
+                Assert.False(f.PictureBox10.Visible)
+                Assert.Equal({Color.White, Color.White}, {f.Label9.BackColor, f.CheckBox3.BackColor})
+            Next
+        End Using
+    End Sub
+
+    Private Shared Sub Hover(control As Control, method As String)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+    End Sub
 End Class
