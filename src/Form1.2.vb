@@ -61,9 +61,10 @@ Partial Public Class Form1
             i = i + vbNewLine + c
         End If
 
+        ' c1 is the flange's second article: like c, it is listed only with CheckBox2 ticked.
         ' These eight articles are exactly the MOE1 entries with ComboBox2 equal to "800". A new
         ' 800-wide entry in MOE1 must also be added here, or c1 will not be listed for it.
-        If b = "R5ST0882" Or b = "R5ST0883" Or b = "R5ST1083" Or b = "R5ST1283" Or b = "R5ST1483" Or b = "R5ST0884" Or b = "R5ST1084" Or b = "R5ST1284" Then
+        If CheckBox2.Checked = True And (b = "R5ST0882" Or b = "R5ST0883" Or b = "R5ST1083" Or b = "R5ST1283" Or b = "R5ST1483" Or b = "R5ST0884" Or b = "R5ST1084" Or b = "R5ST1284") Then
             i = i + vbNewLine + c1
         End If
 

@@ -13,6 +13,10 @@ Public Class SpecificationTests
             Assert.True(f.GroupBox3.Visible)
             f.Button1.PerformClick()
             Assert.Equal(block.Concat({""}).Concat(block), f.TextBox1.Lines)
+            f.Button2.PerformClick()
+            f.CheckBox2.Checked = False
+            f.Button1.PerformClick()
+            Assert.Equal(block.Except({"R5FPST01"}), f.TextBox1.Lines)
         End Using
         Using f = Opened()
             Cabinet(f, "С внутренней дверью", "200", "500", "400")
