@@ -42,10 +42,12 @@ Partial Public Class Form1
         End Try
 
         ' This check runs after the lookups. Clearing i here discards every block gathered by
-        ' earlier clicks.
+        ' earlier clicks, and nothing is listed for the incomplete sizes.
         If ComboBox4.Text = "" Or ComboBox1.Text = "" Or ComboBox2.Text = "" Then
             i = ""
             MsgBox("Необходимо указать габариты шкафа")
+            TextBox1.Text = i
+            Exit Sub
         End If
 
         ' The first block starts the text. Later blocks are separated from the earlier ones by an
@@ -157,9 +159,10 @@ Partial Public Class Form1
     ''' <summary>
     ''' Looks up the enclosure article from the door type in ComboBox8 and the three dimensions,
     ''' compared as exact text. No two conditions can both match, so at most one assigns b and their
-    ''' order does not matter.
+    ''' order does not matter. A combination that matches none leaves b empty.
     ''' </summary>
     Private Sub MOE1()
+        b = ""
 
         ' Every entry builds its code the same way. It is R5ST, then ComboBox1 in hundreds as two
         ' digits, then ComboBox2 in hundreds as one digit (250 gives 9), then ComboBox4 in

@@ -13,11 +13,12 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Sets g only when ComboBox7 selects the modular-equipment panel and ComboBox3 matches one of
-    ''' these items; otherwise g is left as it was. Items are compared as whole strings, so editing
+    ''' these items; otherwise g is left empty. Items are compared as whole strings, so editing
     ''' a combo item needs the same edit here. In each item the leading count equals the product in
     ''' brackets, e.g. "78 (3x26)" is 3 × 26.
     ''' </summary>
     Private Sub MOE2()
+        g = ""
         If ComboBox7.Text = "С панелью для модульного оборудования" And ComboBox3.Text = "20 (2x10)" Then g = "R5TM43"
         If ComboBox7.Text = "С панелью для модульного оборудования" And ComboBox3.Text = "32 (2x16)" Then g = "R5TM44"
         If ComboBox7.Text = "С панелью для модульного оборудования" And ComboBox3.Text = "30 (3x10)" Then g = "R5TM53"
@@ -171,9 +172,10 @@ Partial Public Class Form1
     ''' Picks the cable flange for cabinet code b. Sizes that take no flange show a message that
     ''' none is provided and untick CheckBox2. R5FPST03 sizes warn that a flange with two cutouts
     ''' was added and that at least two membrane entries are advised. For codes listed with no
-    ''' flange, and for codes not listed, c keeps whatever it already held.
+    ''' flange, and for codes not listed, c is left empty.
     ''' </summary>
     Private Sub MOE7()
+        c = ""
         If b = "R5ST0231" Then MsgBox("для данного типоразмера не предусмотрен кабельный фланец") : CheckBox2.Checked = False
         If b = "R5ST0391" Then MsgBox("для данного типоразмера не предусмотрен кабельный фланец") : CheckBox2.Checked = False
         If b = "R5ST0331" Then MsgBox("для данного типоразмера не предусмотрен кабельный фланец") : CheckBox2.Checked = False

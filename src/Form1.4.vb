@@ -12,10 +12,11 @@ Partial Public Class Form1
     ''' <summary>
     ''' Picks y from the pair ComboBox4 and ComboBox2. Each pair is a separate exact text match and
     ''' no two pairs overlap, so at most one branch fires. Some pairs are in neither the code list
-    ''' nor the warning list, such as 250 with 300 or 300 with 400. Those set nothing and warn
+    ''' nor the warning list, such as 250 with 300 or 300 with 400. Those leave y empty and warn
     ''' nothing.
     ''' </summary>
     Private Sub MOE8()
+        Me.y = ""
         If ComboBox4.Text = "200" And ComboBox2.Text = "400" Then
             Me.y = "R5TT042"
         End If
@@ -76,9 +77,10 @@ Partial Public Class Form1
     ''' <summary>
     ''' The code is R5S followed by ComboBox1 divided by ten: 500 gives R5S50 and 1400 gives R5S140.
     ''' Values 200, 300 and 400 refuse door rails and clear CheckBox5. Any other value, such as 900,
-    ''' leaves p unchanged and shows no warning.
+    ''' leaves p empty and shows no warning.
     ''' </summary>
     Private Sub MOE9()
+        Me.p = ""
         If ComboBox1.Text = "500" Then
             Me.p = "R5S50"
         End If
@@ -178,9 +180,10 @@ Partial Public Class Form1
     ''' Picks z from ComboBox1 and ComboBox2 when ComboBox7 holds the inner-door option. The digits
     ''' are ComboBox1 in hundreds followed by ComboBox2 in hundreds, except that 1000 and 1200 drop
     ''' the leading 1. So 500 by 400 gives R5IE54 and 1200 by 800 gives R5IE28. Unlisted pairs leave
-    ''' z unchanged and, unlike in MOE8 and MOE9, raise no warning.
+    ''' z empty and, unlike in MOE8 and MOE9, raise no warning.
     ''' </summary>
     Private Sub MOE13()
+        Me.z = ""
         If ComboBox7.Text = "С внутренней дверью" And ComboBox1.Text = "400" And ComboBox2.Text = "300" Then
             Me.z = "R5IE43"
         End If

@@ -47,7 +47,37 @@ Public Class SpecificationTests
             f.Button1.PerformClick()
             Pick(f.ComboBox4, "150")
             Assert.Equal(1, Boxes(AddressOf f.Button1.PerformClick))
-            Assert.DoesNotContain("", f.TextBox1.Lines)
+            Assert.Equal("", f.TextBox1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub UnlistedChoiceListsNoEarlierArticle()
+        Using f = Opened()
+            Cabinet(f, "Стандартный", "200", "500", "400")
+            f.CheckBox2.Checked = True
+            f.Button1.PerformClick()
+            f.Button2.PerformClick()
+            Pick(f.ComboBox7, "С панелью для модульного оборудования")
+            Pick(f.ComboBox3, "20 (2x10)")
+            f.Button1.PerformClick()
+            Assert.Equal("R5TM43", f.TextBox1.Text.Trim())
+            f.Button2.PerformClick()
+            Pick(f.ComboBox3, "другое")
+            f.Button1.PerformClick()
+            Assert.Equal("", f.TextBox1.Text.Trim())
+        End Using
+        Using f = Opened()
+            Cabinet(f, "С внутренней дверью", "200", "500", "400")
+            f.CheckBox3.Checked = True
+            f.CheckBox5.Checked = True
+            f.Button1.PerformClick()
+            f.Button2.PerformClick()
+            f.ComboBox4.Text = "250"
+            f.ComboBox1.Text = "900"
+            f.ComboBox2.Text = "300"
+            f.Button1.PerformClick()
+            Assert.Equal("", f.TextBox1.Text.Trim())
         End Using
     End Sub
 
