@@ -60,7 +60,8 @@ Partial Public Class Form1
     Private Sub MOE4()
 
         ' The quantity is copied as typed: "R5BCM20, " & "4" & " шт" gives "R5BCM20, 4 шт". If the
-        ' combo text matches no item, t keeps its previous value.
+        ' combo text matches no item, t is left empty.
+        t = ""
         If ComboBox13.Text = "d = 3–7 мм (M12)" Then t = "R5BCM12, " & TextBox2.Text & " шт"
         If ComboBox13.Text = "d = 4–8 мм (M16)" Then t = "R5BCM16, " & TextBox2.Text & " шт"
         If ComboBox13.Text = "d = 6–10 мм (M18)" Then t = "R5BCM18, " & TextBox2.Text & " шт"
@@ -100,7 +101,8 @@ Partial Public Class Form1
     Private Sub MOE5()
 
         ' Same scheme with numeric codes: "d = 9–14 мм (PG 16)" with quantity 3 gives "52900, 3
-        ' шт". If the combo text matches no item, q keeps its previous value.
+        ' шт". If the combo text matches no item, q is left empty.
+        q = ""
         If ComboBox11.Text = "d = 3–6,5 мм (PG 7)" Then q = "52500, " & TextBox3.Text & " шт"
         If ComboBox11.Text = "d = 4–8 мм (PG 9)" Then q = "52600, " & TextBox3.Text & " шт"
         If ComboBox11.Text = "d = 5–10 мм (PG 11)" Then q = "52700, " & TextBox3.Text & " шт"
@@ -127,7 +129,8 @@ Partial Public Class Form1
 
         ' Any on a String is true when it holds at least one character, so each pair of lines is
         ' exclusive. With a quantity the line reads "R5HTC03, 2 шт"; without one it is just
-        ' "R5HTC03".
+        ' "R5HTC03". If the combo text matches no item, l is left empty.
+        l = ""
         If ComboBox6.Text = "6 вводов IP65" And TextBox4.Text.Any Then l = "R5HTC03, " & TextBox4.Text & " шт"
         If ComboBox6.Text = "6 вводов IP65" And TextBox4.Text = "" Then l = "R5HTC03"
 
@@ -147,8 +150,7 @@ Partial Public Class Form1
         If ComboBox6.Text = "36 вводов IP65" And TextBox4.Text = "" Then l = "R5HTKC36"
 
         ' This item text ends with a space and spells "IP 55" with a space, unlike the others. The
-        ' combo item must carry exactly the same characters, or neither branch fires and l stays
-        ' as it was.
+        ' combo item must carry exactly the same characters, or neither branch fires.
         If ComboBox6.Text = "10 вводов IP 55 V0 " And TextBox4.Text.Any Then l = "R5HTB10, " & TextBox4.Text & " шт"
         If ComboBox6.Text = "10 вводов IP 55 V0 " And TextBox4.Text = "" Then l = "R5HTB10"
 

@@ -126,6 +126,11 @@ Public Class SpecificationTests
             Pick(f.ComboBox6, "6 вводов IP65")
             f.Button8.PerformClick()
             Assert.Equal({"", "R5BCM20, 4 шт", "52900, 3 шт", "R5HTC03, 2 шт", "R5HTC03"}, f.TextBox1.Lines)
+            Dim listed = f.TextBox1.Text
+            f.Button3.PerformClick()
+            f.Button6.PerformClick()
+            f.Button8.PerformClick()
+            Assert.Equal(listed, f.TextBox1.Text.TrimEnd())
             Assert.Equal("", f.ComboBox13.Text & f.TextBox2.Text & f.ComboBox11.Text & f.TextBox3.Text & f.ComboBox6.Text & f.TextBox4.Text)
         End Using
     End Sub
