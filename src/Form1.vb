@@ -252,8 +252,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub ComboBox8_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox8.SelectedIndexChanged
 
-        ' This handler adds to the depth list without emptying it. The list is emptied when the
-        ' type changes, so choosing a door again for the same type adds the depths again.
+        ' Empties the depth list first, so choosing a door again for the same type adds no depth
+        ' twice.
+        ComboBox4.Items.Clear()
         If ComboBox7.Text = "Стандартный" And ComboBox8.Text = "Одностворчатая" Then
             ComboBox4.Items.Add("150")
             ComboBox4.Items.Add("200")
