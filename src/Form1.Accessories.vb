@@ -2,8 +2,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' g, l, t and q are filled by the MOE routines. i accumulates every appended line and is what
-    ''' TextBox1 shows.
+    ''' g, l, t and q are filled by the Find routines below. i accumulates every appended line and is
+    ''' what TextBox1 shows.
     ''' </summary>
     Private l As String
     Private t As String
@@ -17,7 +17,7 @@ Partial Public Class Form1
     ''' a combo item needs the same edit here. In each item the leading count equals the product in
     ''' brackets, e.g. "78 (3x26)" is 3 × 26.
     ''' </summary>
-    Private Sub MOE2()
+    Private Sub FindModulePanel()
         g = ""
         If ComboBox7.Text = "С панелью для модульного оборудования" And ComboBox3.Text = "20 (2x10)" Then g = "R5TM43"
         If ComboBox7.Text = "С панелью для модульного оборудования" And ComboBox3.Text = "32 (2x16)" Then g = "R5TM44"
@@ -35,7 +35,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Maps ComboBox6 text to the membrane entry code alone, with no quantity.
     ''' </summary>
-    Private Sub MOE3()
+    Private Sub FindMembraneEntryCode()
         If ComboBox6.Text = "6 вводов IP65" Then l = "R5HTC03"
         If ComboBox6.Text = "16 вводов IP54" Then l = "R5HTC16"
         If ComboBox6.Text = "25 вводов IP55-IP65" Then l = "R5HTC25"
@@ -57,7 +57,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub MOE4()
+    Private Sub FindMetricGland()
 
         ' The quantity is copied as typed: "R5BCM20, " & "4" & " шт" gives "R5BCM20, 4 шт". If the
         ' combo text matches no item, t is left empty.
@@ -81,8 +81,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        ' MOE4 reads ComboBox13 and TextBox2, so it has to run before both are cleared below.
-        MOE4()
+        ' FindMetricGland reads ComboBox13 and TextBox2, so it has to run before both are cleared
+        ' below.
+        FindMetricGland()
         ' i starts as Nothing, which concatenation treats as an empty string, so the first
         ' specification line is preceded by a line break.
         i = i + vbCrLf + t
@@ -98,7 +99,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MOE5()
+    Private Sub FindPgGland()
 
         ' Same scheme with numeric codes: "d = 9–14 мм (PG 16)" with quantity 3 gives "52900, 3
         ' шт". If the combo text matches no item, q is left empty.
@@ -117,7 +118,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        MOE5()
+        FindPgGland()
         i = i + vbCrLf + q
         TextBox1.Text = i
         ComboBox11.SelectedIndex = -1
@@ -125,7 +126,7 @@ Partial Public Class Form1
         TextBox3.Text = ""
     End Sub
 
-    Private Sub MOE6()
+    Private Sub FindMembraneEntry()
 
         ' Any on a String is true when it holds at least one character, so each pair of lines is
         ' exclusive. With a quantity the line reads "R5HTC03, 2 шт"; without one it is just
@@ -161,7 +162,7 @@ Partial Public Class Form1
     ''' TextBox4 for the next entry.
     ''' </summary>
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
-        MOE6()
+        FindMembraneEntry()
         i = i + vbCrLf + l
         TextBox1.Text = i
         ComboBox6.SelectedIndex = -1
@@ -176,7 +177,7 @@ Partial Public Class Form1
     ''' was added and that at least two membrane entries are advised. For codes listed with no
     ''' flange, and for codes not listed, c is left empty.
     ''' </summary>
-    Private Sub MOE7()
+    Private Sub FindFlange()
         c = ""
         If b = "R5ST0231" Then MsgBox("для данного типоразмера не предусмотрен кабельный фланец") : CheckBox2.Checked = False
         If b = "R5ST0391" Then MsgBox("для данного типоразмера не предусмотрен кабельный фланец") : CheckBox2.Checked = False

@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' nor the warning list, such as 250 with 300 or 300 with 400. Those leave y empty and warn
     ''' nothing.
     ''' </summary>
-    Private Sub MOE8()
+    Private Sub FindHood()
         Me.y = ""
         If ComboBox4.Text = "200" And ComboBox2.Text = "400" Then
             Me.y = "R5TT042"
@@ -79,7 +79,7 @@ Partial Public Class Form1
     ''' Values 200, 300 and 400 refuse door rails and clear CheckBox5. Any other value, such as 900,
     ''' leaves p empty and shows no warning.
     ''' </summary>
-    Private Sub MOE9()
+    Private Sub FindDoorRails()
         Me.p = ""
         If ComboBox1.Text = "500" Then
             Me.p = "R5S50"
@@ -118,11 +118,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Appends without clearing, so ComboBox3 must be emptied before this or MOE11 runs, or the
-    ''' entries pile up. Each total is the product in brackets, for example 4x26 = 104. None of
-    ''' these texts is matched by MOE12.
+    ''' Appends without clearing, so ComboBox3 must be emptied before this or AddUnitCounts runs, or
+    ''' the entries pile up. Each total is the product in brackets, for example 4x26 = 104. None of
+    ''' these texts is matched by FindRotatingFrame.
     ''' </summary>
-    Private Sub MOE10()
+    Private Sub AddModuleCounts()
         ComboBox3.Items.Add("другое")
         ComboBox3.Items.Add("20 (2x10)")
         ComboBox3.Items.Add("32 (2x16)")
@@ -138,10 +138,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' These are the only ComboBox3 texts MOE12 recognises. Like MOE10, this appends without
-    ''' clearing.
+    ''' These are the only ComboBox3 texts FindRotatingFrame recognises. Like AddModuleCounts, this
+    ''' appends without clearing.
     ''' </summary>
-    Private Sub MOE11()
+    Private Sub AddUnitCounts()
         ComboBox3.Items.Add("3U")
         ComboBox3.Items.Add("6U")
         ComboBox3.Items.Add("9U")
@@ -155,7 +155,7 @@ Partial Public Class Form1
     ''' follow the unit count (9U gives R5TIE660, 12U gives R5TIE860), so each size needs its own
     ''' row.
     ''' </summary>
-    Private Sub MOE12()
+    Private Sub FindRotatingFrame()
         If ComboBox7.Text = "С поворотной рамой для 19'' оборудования" And ComboBox3.Text = "3U" Then
             Me.u = "R5TIE460"
         End If
@@ -180,9 +180,9 @@ Partial Public Class Form1
     ''' Picks z from ComboBox1 and ComboBox2 when ComboBox7 holds the inner-door option. The digits
     ''' are ComboBox1 in hundreds followed by ComboBox2 in hundreds, except that 1000 and 1200 drop
     ''' the leading 1. So 500 by 400 gives R5IE54 and 1200 by 800 gives R5IE28. Unlisted pairs leave
-    ''' z empty and, unlike in MOE8 and MOE9, raise no warning.
+    ''' z empty and, unlike in FindHood and FindDoorRails, raise no warning.
     ''' </summary>
-    Private Sub MOE13()
+    Private Sub FindInnerDoor()
         Me.z = ""
         If ComboBox7.Text = "С внутренней дверью" And ComboBox1.Text = "400" And ComboBox2.Text = "300" Then
             Me.z = "R5IE43"

@@ -23,18 +23,18 @@ Partial Public Class Form1
         ' An exception from any lookup below only shows a message. The article list is still
         ' assembled afterwards from whatever values the fields hold at that point.
         Try
-            ' Every door variant takes its enclosure article from MOE1. The variant-specific call
-            ' on the following line always runs after it.
-            If ComboBox7.Text = "Стандартный" Then MOE1()
-            If ComboBox7.Text = "С внутренней дверью" Then MOE1()
-            If ComboBox7.Text = "С внутренней дверью" Then MOE13()
-            If ComboBox7.Text = "С поворотной рамой для 19'' оборудования" Then MOE1()
-            If ComboBox7.Text = "С поворотной рамой для 19'' оборудования" Then MOE12()
-            If ComboBox7.Text = "С панелью для модульного оборудования" Then MOE1()
-            If ComboBox7.Text = "С панелью для модульного оборудования" Then MOE2()
-            If CheckBox2.Checked = True Then MOE7()
-            If CheckBox3.Checked = True Then MOE8()
-            If CheckBox5.Checked = True Then MOE9()
+            ' Every door variant takes its enclosure article from FindEnclosure. The variant-specific
+            ' call on the following line always runs after it.
+            If ComboBox7.Text = "Стандартный" Then FindEnclosure()
+            If ComboBox7.Text = "С внутренней дверью" Then FindEnclosure()
+            If ComboBox7.Text = "С внутренней дверью" Then FindInnerDoor()
+            If ComboBox7.Text = "С поворотной рамой для 19'' оборудования" Then FindEnclosure()
+            If ComboBox7.Text = "С поворотной рамой для 19'' оборудования" Then FindRotatingFrame()
+            If ComboBox7.Text = "С панелью для модульного оборудования" Then FindEnclosure()
+            If ComboBox7.Text = "С панелью для модульного оборудования" Then FindModulePanel()
+            If CheckBox2.Checked = True Then FindFlange()
+            If CheckBox3.Checked = True Then FindHood()
+            If CheckBox5.Checked = True Then FindDoorRails()
 
 
         Catch ex As Exception
@@ -64,8 +64,8 @@ Partial Public Class Form1
         End If
 
         ' c1 is the flange's second article: like c, it is listed only with CheckBox2 ticked.
-        ' These eight articles are exactly the MOE1 entries with ComboBox2 equal to "800". A new
-        ' 800-wide entry in MOE1 must also be added here, or c1 will not be listed for it.
+        ' These eight articles are exactly the FindEnclosure entries with ComboBox2 equal to "800". A
+        ' new 800-wide entry in FindEnclosure must also be added here, or c1 will not be listed for it.
         If CheckBox2.Checked = True And (b = "R5ST0882" Or b = "R5ST0883" Or b = "R5ST1083" Or b = "R5ST1283" Or b = "R5ST1483" Or b = "R5ST0884" Or b = "R5ST1084" Or b = "R5ST1284") Then
             i = i + vbNewLine + c1
         End If
@@ -161,7 +161,7 @@ Partial Public Class Form1
     ''' compared as exact text. No two conditions can both match, so at most one assigns b and their
     ''' order does not matter. A combination that matches none leaves b empty.
     ''' </summary>
-    Private Sub MOE1()
+    Private Sub FindEnclosure()
         b = ""
 
         ' Every entry builds its code the same way. It is R5ST, then ComboBox1 in hundreds as two

@@ -52,7 +52,7 @@ Partial Public Class Form1
             ComboBox1.Enabled = True
             ComboBox2.Enabled = True
             ComboBox4.Enabled = True
-            MOE10()
+            AddModuleCounts()
         End If
         If a = "С панелью для модульного оборудования" Then
             ST.Visible = False
@@ -71,7 +71,7 @@ Partial Public Class Form1
             ComboBox1.Enabled = True
             ComboBox2.Enabled = True
             ComboBox4.Enabled = True
-            MOE10()
+            AddModuleCounts()
         End If
         If a = "С внутренней дверью" Then
             ST.Visible = False
@@ -90,7 +90,7 @@ Partial Public Class Form1
             ComboBox1.Enabled = True
             ComboBox2.Enabled = True
             ComboBox4.Enabled = True
-            MOE10()
+            AddModuleCounts()
         End If
         If a = "С поворотной рамой для 19'' оборудования" Then
             ST.Visible = False
@@ -109,12 +109,13 @@ Partial Public Class Form1
             ComboBox1.Enabled = True
             ComboBox2.Enabled = True
             ComboBox4.Enabled = True
-            ' The rotating-frame type calls MOE11 while the other three types call MOE10.
-            MOE11()
+            ' The rotating-frame type calls AddUnitCounts while the other three types call
+            ' AddModuleCounts.
+            AddUnitCounts()
         End If
 
         ' Both steel entries hide every picture. They do not clear the other choices, re-enable
-        ' the lists or call MOE10 or MOE11.
+        ' the lists or call AddModuleCounts or AddUnitCounts.
         If a = "Нержавеющая сталь AISI 304" Then
             ST.Visible = False
             PictureBox1.Visible = False
