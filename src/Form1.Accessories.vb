@@ -1,6 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' g, l, t and q are filled by the Find routines below. i accumulates every appended line and is
     ''' what TextBox1 shows.

@@ -1,6 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     'Является обязательной для конструктора форм Windows Forms
     Private components As System.ComponentModel.IContainer
 

@@ -1,6 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     Dim b As String
     Dim c As String
     Dim c1 As String

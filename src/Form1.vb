@@ -1,6 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Holds the selected type text while the type handler runs and is set from ComboBox7 on every
     ''' type change.
